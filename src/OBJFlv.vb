@@ -1,0 +1,3 @@
+Public Class OBJFlv
+    Inherits LMHypKernelWrp10.KernelManageObject.CLMManageObject
+End Class
