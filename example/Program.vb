@@ -1,4 +1,4 @@
-' The host's part: a kernel object from the arguments, shown as the property grid shows it.
+' The host's part: the arguments' kernel object, as the property grid sees it.
 Module Program
     Sub Main(ByVal args As String())
         Dim p As New LMFlv.VideoPropertyClass(New LMHypKernelWrp10.CLMObject With {.ToolTip = args(0), .RollOver = args(1), .Event_Action = args(2)}, New LMFlv.OBJFlv)
